@@ -176,6 +176,7 @@ Public Class Form1
         vertical = Lector2.ReadToEnd()
         Lector2.Close()
 
+        Me.StartPosition = FormStartPosition.Manual
         Me.Location = New System.Drawing.Point(horizontal, vertical)
 
 
