@@ -30,8 +30,8 @@ Public MustInherit Class Prueba
     End Function
 
     ''' <summary>
-    ''' Raises a control's event through its protected On... method, as Windows Forms does; under
-    ''' Xvfb with no window manager, activation and clicks on a PictureBox don't reach the form.
+    ''' Raises a control's event through its protected On... method, as Windows Forms does: a
+    ''' PictureBox has no PerformClick, and under Xvfb with no window manager nothing activates a form.
     ''' </summary>
     Protected Sub Lanzar(c As Control, metodo As String)
         c.GetType().GetMethod(metodo, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
