@@ -10,7 +10,7 @@ Public MustInherit Class Prueba
     Implements IDisposable
 
     Private ReadOnly anterior As String = Directory.GetCurrentDirectory()
-    Protected ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly carpeta As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
 
     Protected Sub New()
         Directory.CreateDirectory(carpeta)
