@@ -28,13 +28,17 @@ Public Class Form1
     ''' FileOpen.
     ''' </summary>
     Sub guardar_pos()
+        ' A minimized form stands off-screen, so its normal position is saved instead.
+        Dim posicion As System.Drawing.Point = Me.Location
+        If Me.WindowState = FormWindowState.Minimized Then posicion = Me.RestoreBounds.Location
+
         ' The path is relative, so the file lands in the current working directory.
         FileOpen(1, "hor.cfg", OpenMode.Output)
-        Print(1, Me.Location.X)
+        Print(1, posicion.X)
         FileClose()
 
         FileOpen(1, "ver.cfg", OpenMode.Output)
-        Print(1, Me.Location.Y)
+        Print(1, posicion.Y)
         FileClose()
     End Sub
 
@@ -300,53 +304,53 @@ Public Class Form1
                 If exacta.Checked = True Then
                     ' %22 is a double quote, so "hola" becomes q=%22hola%22 and is searched as an
                     ' exact phrase.
-                    direccion_buscada = "http://www.google.es/search?sourceid=navclient&hl=es&ie=UTF-8&rls=GGLI,GGLI:2005-43,GGLI:es&q=%22" & Me.busqueda.Text & "%22"
+                    direccion_buscada = "http://www.google.es/search?sourceid=navclient&hl=es&ie=UTF-8&rls=GGLI,GGLI:2005-43,GGLI:es&q=%22" & Uri.EscapeDataString(Me.busqueda.Text) & "%22"
                 Else
-                    direccion_buscada = "http://www.google.es/search?sourceid=navclient&hl=es&ie=UTF-8&rls=GGLI,GGLI:2005-43,GGLI:es&q=" & Me.busqueda.Text
+                    direccion_buscada = "http://www.google.es/search?sourceid=navclient&hl=es&ie=UTF-8&rls=GGLI,GGLI:2005-43,GGLI:es&q=" & Uri.EscapeDataString(Me.busqueda.Text)
                 End If
             Case 1
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & " meters in yards&btnG=B%C3%BAsqueda&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & " meters in yards&btnG=B%C3%BAsqueda&meta="
 
             Case 2
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & " yards in meters&btnG=B%C3%BAsqueda&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & " yards in meters&btnG=B%C3%BAsqueda&meta="
 
             Case 3
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & " EUR in USD&btnG=B%C3%BAsqueda&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & " EUR in USD&btnG=B%C3%BAsqueda&meta="
 
             Case 4
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & " USD in EUR&btnG=B%C3%BAsqueda&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & " USD in EUR&btnG=B%C3%BAsqueda&meta="
 
             Case 5
                 ' %3A is a colon, so "casa" becomes q=define%3Acasa, the define: operator.
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=define%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=define%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
 
             Case 6
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=cache%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=cache%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
 
             Case 7
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=link%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=link%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
 
             Case 8
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=related%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=related%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
 
             Case 9
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=info%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=info%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 10
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=site%3A" & Me.aux.Text & " " & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=site%3A" & Uri.EscapeDataString(Me.aux.Text) & " " & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 11
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=intitle%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=intitle%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 12
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=allintitle%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=allintitle%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 13
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=inURL%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=inURL%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 14
-                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=allinURL%3A" & Me.busqueda.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=allinURL%3A" & Uri.EscapeDataString(Me.busqueda.Text) & "&meta="
             Case 15
                 ' A plus in the query stands for a space, so "a" and "b" give "a * b".
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & "+*+" & Me.aux.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & "+*+" & Uri.EscapeDataString(Me.aux.Text) & "&meta="
             Case 16
                 ' For example, "10" and "20" give "10 .. 20", a numeric range.
-                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Me.busqueda.Text & "+..+" & Me.aux.Text & "&meta="
+                direccion_buscada = "http://www.google.es/search?hl=es&q=" & Uri.EscapeDataString(Me.busqueda.Text) & "+..+" & Uri.EscapeDataString(Me.aux.Text) & "&meta="
         End Select
 
     End Sub
@@ -379,7 +383,7 @@ Public Class Form1
 
     Private Sub aux_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles aux.LostFocus
 
-        If aux.Text = "" Then
+        If aux.Text = "" And ComboBox2.SelectedIndex = 10 Then
             aux.Text = "http://"
         End If
 

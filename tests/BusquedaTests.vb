@@ -9,8 +9,8 @@ Public Class BusquedaTests
         f.busqueda.Text = "hola mundo"
         f.Button1.PerformClick()
 
-        Assert.Equal(estandar & "hola mundo", File.ReadAllText("gs_dir.cfg"))
-        Assert.Equal(estandar & "hola mundo", Abierto(Of nav)().Text)
+        Assert.Equal(estandar & "hola%20mundo", File.ReadAllText("gs_dir.cfg"))
+        Assert.Equal(estandar & "hola%20mundo", Abierto(Of nav)().Text)
     End Sub
 
     <Fact>
@@ -20,7 +20,7 @@ Public Class BusquedaTests
         f.busqueda.Text = "hola mundo"
         f.Button1.PerformClick()
 
-        Assert.Equal(estandar & "hola mundo", LeerIexplore())
+        Assert.Equal(estandar & "hola%20mundo", LeerIexplore())
         Assert.Empty(Application.OpenForms.OfType(Of nav)())
     End Sub
 
@@ -39,7 +39,7 @@ Public Class BusquedaTests
             (0, True, "hola", "", estandar & "%22hola%22"),
             (1, False, "5", "", "http://www.google.es/search?hl=es&q=5 meters in yards&btnG=B%C3%BAsqueda&meta="),
             (5, False, "casa", "", "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=define%3Acasa&meta="),
-            (10, False, "casa", "http://a.es", "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=site%3Ahttp://a.es casa&meta="),
+            (10, False, "casa", "http://a.es", "http://www.google.es/search?hl=es&rls=GGLI%2CGGLI%3A2005-43%2CGGLI%3Aes&q=site%3Ahttp%3A%2F%2Fa.es casa&meta="),
             (15, False, "a", "b", "http://www.google.es/search?hl=es&q=a+*+b&meta="),
             (16, False, "10", "20", "http://www.google.es/search?hl=es&q=10+..+20&meta=")}
 

@@ -75,7 +75,8 @@ Public Class Form1Tests
     <Fact>
     Public Sub SegundoCampo()
         Dim f As Form1 = Abrir()
-        f.ComboBox2.SelectedIndex = 15
+        f.ComboBox2.SelectedIndex = 10
+        f.aux.Text = ""
         f.aux.Focus()
         Application.DoEvents()
 
