@@ -126,11 +126,10 @@ Public Class Form1
         Lector3.Close()
 
         Dim Lector4 As New StreamReader("tra.cfg")
-        Dim Lector5 As StreamReader
         Dim tr As Integer = Lector4.ReadToEnd()
         Lector4.Close()
 
-        Lector5 = New StreamReader("exa.cfg")
+        Dim Lector5 As New StreamReader("exa.cfg")
         ex = Lector5.ReadToEnd()
         Lector5.Close()
 
